@@ -66,7 +66,7 @@ Public MustInherit Class Ui
 
     ' Runs the message loop until the condition holds, or for the given time when there is none.
     Protected Function Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 5000) As Boolean
-        Dim stopAt As Date = Now.AddMilliseconds(If(until Is Nothing, 100, ms))
+        Dim stopAt As Date = Now.AddMilliseconds(If(until Is Nothing, 20, ms))
         Do
             Application.DoEvents()
             If until IsNot Nothing AndAlso until() Then Return True
