@@ -64,9 +64,9 @@ Public MustInherit Class Ui
         GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(name), {args})
     End Sub
 
-    ' Runs the message loop until the condition holds, or for the given time when there is none.
-    Protected Function Pump(Optional until As Func(Of Boolean) = Nothing, Optional ms As Integer = 5000) As Boolean
-        Dim stopAt As Date = Now.AddMilliseconds(If(until Is Nothing, 20, ms))
+    ' Runs the message loop until the condition holds (five seconds at most), or briefly when there is none.
+    Protected Function Pump(Optional until As Func(Of Boolean) = Nothing) As Boolean
+        Dim stopAt As Date = Now.AddMilliseconds(If(until Is Nothing, 20, 5000))
         Do
             Application.DoEvents()
             If until IsNot Nothing AndAlso until() Then Return True
@@ -85,7 +85,7 @@ Public MustInherit Class Ui
         End Try
     End Function
 
-    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+    Public Sub Dispose() Implements IDisposable.Dispose
         Closer.Stop()
         If Not Form.IsDisposed Then Form.Close()
         Pump()
