@@ -130,5 +130,6 @@ Public Class ServerTests
         Click("Button12")
         Assert.True(Shows("list too long,pls  to more order"))
         Assert.Equal("", Text("TextBox301"))
+        Assert.True(Ctl("Button12").Enabled)
     End Sub
 End Class
